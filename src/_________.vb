@@ -1,0 +1,9 @@
+''' <summary>
+''' Start screen, where Button2 creates an activity and Button1 opens one.
+''' </summary>
+Public Class מסך_פתיחה
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+
+    End Sub
+End Class
