@@ -4,6 +4,7 @@
 Public Class מסך_פתיחה
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-
+        Form2.Visible = True
+        Me.Visible = False
     End Sub
 End Class
