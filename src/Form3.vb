@@ -52,8 +52,8 @@ Public Class סיכום
         MetodaDescription.Text = Form2.GlobalVariables.metoda6_description
             MetodaTime.Value = Form2.GlobalVariables.metoda6_time
             MetodaType.Text = Form2.GlobalVariables.metoda6_type
-            MetodaAttachments.Text = Form2.GlobalVariables.metoda5_attachments
-            MetodaTools.Text = Form2.GlobalVariables.metoda5_tools
+            MetodaAttachments.Text = Form2.GlobalVariables.metoda6_attachments
+            MetodaTools.Text = Form2.GlobalVariables.metoda6_tools
         End If
     End Sub
 

@@ -121,9 +121,8 @@ Public Class בונה_מתודות
     End Sub
 
     ''' <summary>
-    ''' Overwrites the selected slot whether or not it was added before. It writes only description,
-    ''' time and type. Attachments and tools keep whatever values the slot already held, which is
-    ''' empty if the slot was never added.
+    ''' Overwrites the selected slot whether or not it was added before: description, time, type,
+    ''' attachments and tools.
     ''' </summary>
     Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
         ' Uses the same checks as the add path, so an update cannot store an empty description or
@@ -135,6 +134,8 @@ Public Class בונה_מתודות
                 Form2.GlobalVariables.metoda1_description = MetodaDescription.Text
                 Form2.GlobalVariables.metoda1_time = MetodaTime.Value
                 Form2.GlobalVariables.metoda1_type = MetodaType.SelectedItem
+                Form2.GlobalVariables.metoda1_attachments = MetodaAttachments.Text
+                Form2.GlobalVariables.metoda1_tools = MetodaTools.Text
                 ' Marking the slot as used here means a step created through update is also
                 ' refused by the add path afterwards.
                 Form2.GlobalVariables.metoda1_used = True
@@ -144,6 +145,8 @@ Public Class בונה_מתודות
                 Form2.GlobalVariables.metoda2_description = MetodaDescription.Text
                 Form2.GlobalVariables.metoda2_time = MetodaTime.Value
                 Form2.GlobalVariables.metoda2_type = MetodaType.SelectedItem
+                Form2.GlobalVariables.metoda2_attachments = MetodaAttachments.Text
+                Form2.GlobalVariables.metoda2_tools = MetodaTools.Text
                 Form2.GlobalVariables.metoda2_used = True
                 MessageBox.Show("!מתודה 2 עודכנה בהצלחה")
 
@@ -151,6 +154,8 @@ Public Class בונה_מתודות
                 Form2.GlobalVariables.metoda3_description = MetodaDescription.Text
                 Form2.GlobalVariables.metoda3_time = MetodaTime.Value
                 Form2.GlobalVariables.metoda3_type = MetodaType.SelectedItem
+                Form2.GlobalVariables.metoda3_attachments = MetodaAttachments.Text
+                Form2.GlobalVariables.metoda3_tools = MetodaTools.Text
                 Form2.GlobalVariables.metoda3_used = True
                 MessageBox.Show("!מתודה 3 עודכנה בהצלחה")
 
@@ -158,6 +163,8 @@ Public Class בונה_מתודות
                 Form2.GlobalVariables.metoda4_description = MetodaDescription.Text
                 Form2.GlobalVariables.metoda4_time = MetodaTime.Value
                 Form2.GlobalVariables.metoda4_type = MetodaType.SelectedItem
+                Form2.GlobalVariables.metoda4_attachments = MetodaAttachments.Text
+                Form2.GlobalVariables.metoda4_tools = MetodaTools.Text
                 Form2.GlobalVariables.metoda4_used = True
                 MessageBox.Show("!מתודה 4 עודכנה בהצלחה")
 
@@ -165,6 +172,8 @@ Public Class בונה_מתודות
                 Form2.GlobalVariables.metoda5_description = MetodaDescription.Text
                 Form2.GlobalVariables.metoda5_time = MetodaTime.Value
                 Form2.GlobalVariables.metoda5_type = MetodaType.SelectedItem
+                Form2.GlobalVariables.metoda5_attachments = MetodaAttachments.Text
+                Form2.GlobalVariables.metoda5_tools = MetodaTools.Text
                 Form2.GlobalVariables.metoda5_used = True
                 MessageBox.Show("!מתודה 5 עודכנה בהצלחה")
 
@@ -172,6 +181,8 @@ Public Class בונה_מתודות
                 Form2.GlobalVariables.metoda6_description = MetodaDescription.Text
                 Form2.GlobalVariables.metoda6_time = MetodaTime.Value
                 Form2.GlobalVariables.metoda6_type = MetodaType.SelectedItem
+                Form2.GlobalVariables.metoda6_attachments = MetodaAttachments.Text
+                Form2.GlobalVariables.metoda6_tools = MetodaTools.Text
                 Form2.GlobalVariables.metoda6_used = True
                 MessageBox.Show("!מתודה 6 עודכנה בהצלחה")
             End If
