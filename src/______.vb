@@ -21,10 +21,12 @@ Public Class מתודות
             CancellationToken.None,
             Nothing,
             Nothing).Result
-        ' This replaces the credential-less instance created with the field.
+        ' This replaces the credential-less instance created with the field. With DRIVE_BASE_URI
+        ' unset, BaseUri is Nothing and the library uses the real Drive.
         service = New DriveService(New BaseClientService.Initializer With {
             .HttpClientInitializer = credential,
-            .ApplicationName = "Google Drive Peulots"
+            .ApplicationName = "Google Drive Peulots",
+            .BaseUri = Environment.GetEnvironmentVariable("DRIVE_BASE_URI")
         })
     End Sub
     Private Sub Label1_Click(sender As Object, e As EventArgs)
