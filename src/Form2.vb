@@ -51,6 +51,27 @@ Public Class Form2
         Public Shared metoda6_attachments As String
         Public Shared metoda6_tools As String
         Public Shared metoda6_used As Boolean
+
+        ''' <summary>
+        ''' Writes the activity to an XML file, one element for each field.
+        ''' </summary>
+        Public Shared Sub SaveTo(path As String)
+            Dim activity As New XElement("activity")
+            For Each field In GetType(GlobalVariables).GetFields()
+                activity.Add(New XElement(field.Name, field.GetValue(Nothing)))
+            Next
+            activity.Save(path)
+        End Sub
+
+        ''' <summary>
+        ''' Reads back an activity that SaveTo wrote.
+        ''' </summary>
+        Public Shared Sub OpenFrom(path As String)
+            Dim activity = XElement.Load(path)
+            For Each field In GetType(GlobalVariables).GetFields()
+                field.SetValue(Nothing, Convert.ChangeType(activity.Element(field.Name).Value, field.FieldType, Globalization.CultureInfo.InvariantCulture))
+            Next
+        End Sub
     End Class
 
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -81,6 +102,13 @@ Public Class Form2
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         זמן_משחק.Visible = True
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Dim dialog As New SaveFileDialog
+        If dialog.ShowDialog = DialogResult.OK Then
+            GlobalVariables.SaveTo(dialog.FileName)
+        End If
     End Sub
 
     ''' <summary>

@@ -7,4 +7,13 @@ Public Class מסך_פתיחה
         Form2.Visible = True
         Me.Visible = False
     End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim dialog As New OpenFileDialog
+        If dialog.ShowDialog = DialogResult.OK Then
+            Form2.GlobalVariables.OpenFrom(dialog.FileName)
+            Form2.Visible = True
+            Me.Visible = False
+        End If
+    End Sub
 End Class
