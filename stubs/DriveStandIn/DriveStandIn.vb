@@ -59,7 +59,7 @@ Public Class DriveStandIn
             If request.Headers("Content-Encoding") = "gzip" Then body = New GZipStream(body, CompressionMode.Decompress)
             Dim metadata = New StreamReader(body).ReadToEnd()
             id = Guid.NewGuid().ToString("N")
-            sessions(id) = If(metadata = "", New JObject, JObject.Parse(metadata))
+            sessions(id) = JObject.Parse(metadata)
             response.AddHeader("Location", root & "upload/drive/v3/files?uploadType=resumable&upload_id=" & id)
         ElseIf request.HttpMethod = "PUT" AndAlso id IsNot Nothing AndAlso sessions.ContainsKey(id) Then
             ' Content-Range: "bytes first-last/total", or "bytes */total" when no bytes are sent.
