@@ -38,17 +38,34 @@ Public Class מתודות
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' Until a file is chosen, the caption of Button3 is the designer's and names no file.
+        If Not IO.File.Exists(Button3.Text) Then
+            MessageBox.Show("Choose a file to upload first")
+            Exit Sub
+        End If
         ' A fresh DriveService has no credentials, and its application name shows whether
         ' createservice already ran, so sign-in happens only on the first upload.
         If service.ApplicationName <> "Google Drive Peulots" Then
-            createservice()
+            ' A failed or refused sign-in leaves the service as it was, so the next upload tries again.
+            Try
+                createservice()
+            Catch ex As Exception
+                MessageBox.Show("Sign-in failed: " + ex.Message)
+                Exit Sub
+            End Try
         End If
         Dim filemetadata As New Data.File
         ' The caption of Button3 holds the path chosen in Button3_Click.
+        filemetadata.Name = IO.Path.GetFileName(Button3.Text)
+        filemetadata.MimeType = System.Web.MimeMapping.GetMimeMapping(Button3.Text)
         Dim bytes As Byte() = IO.File.ReadAllBytes(Button3.Text)
         Dim stream As New System.IO.MemoryStream(bytes)
         Dim request As FilesResource.CreateMediaUpload = service.Files.Create(filemetadata, stream, filemetadata.MimeType)
-        request.Upload()
+        Dim progress = request.Upload()
+        If progress.Status <> Google.Apis.Upload.UploadStatus.Completed Then
+            MessageBox.Show("Upload failed: " + progress.Exception.Message)
+            Exit Sub
+        End If
         Dim file As Data.File = request.ResponseBody
         MessageBox.Show("Upload success, File id is:" + file.Id)
     End Sub

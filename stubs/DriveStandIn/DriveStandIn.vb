@@ -1,7 +1,7 @@
 ' Stand-in for Google Drive and Google's sign-in, which can't be reached from every machine.
 ' On start it stores a fresh sign-in token for "user" where the Google.Apis library looks first,
 ' then takes the resumable uploads that DriveService sends with that token, keeping each
-' uploaded file under its new id in the folder it is given.
+' uploaded file under its new id, and its metadata as id.json, in the folder it is given.
 Imports System.IO
 Imports System.IO.Compression
 Imports System.Net
@@ -75,6 +75,7 @@ Public Class DriveStandIn
             Else
                 Dim created = sessions(id)
                 created("id") = id
+                File.WriteAllText(Path.Combine(folder, id & ".json"), created.ToString())
                 Dim answer = Text.Encoding.UTF8.GetBytes(created.ToString())
                 response.ContentType = "application/json; charset=UTF-8"
                 response.OutputStream.Write(answer, 0, answer.Length)
