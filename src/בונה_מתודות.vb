@@ -1,5 +1,5 @@
 Public Class בונה_מתודות
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MetodaSelect.SelectedIndexChanged
+    Private Sub MetodaSelect_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MetodaSelect.SelectedIndexChanged
 
     End Sub
 
@@ -7,7 +7,7 @@ Public Class בונה_מתודות
     ''' Adds the selected step only if its slot is still free. An occupied slot is left as it is,
     ''' and the user is sent to the update button instead.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles AddMetodaButton.Click
+    Private Sub AddMetodaButton_Click(sender As Object, e As EventArgs) Handles AddMetodaButton.Click
         ' Nothing selected in a combo box counts as equal to "" in Visual Basic, so an empty
         ' selection is rejected here. A duration of 0 is rejected too. Or evaluates all four
         ' checks, not just the first that fails.
@@ -116,7 +116,7 @@ Public Class בונה_מתודות
         Me.Close()
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MetodaType.SelectedIndexChanged
+    Private Sub MetodaType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MetodaType.SelectedIndexChanged
 
     End Sub
 
@@ -124,7 +124,7 @@ Public Class בונה_מתודות
     ''' Overwrites the selected slot whether or not it was added before: description, time, type,
     ''' attachments and tools.
     ''' </summary>
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Uses the same checks as the add path, so an update cannot store an empty description or
         ' a zero duration.
         If MetodaDescription.Text = "" Or MetodaTime.Value = 0 Or MetodaType.SelectedItem = "" Or MetodaSelect.SelectedItem = "" Then

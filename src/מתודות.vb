@@ -72,10 +72,10 @@ Public Class מתודות
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 
-        Dim diaolog As New OpenFileDialog
-        If diaolog.ShowDialog = DialogResult.OK Then
+        Dim dialog As New OpenFileDialog
+        If dialog.ShowDialog = DialogResult.OK Then
             ' Cancelling keeps the previous path in the caption.
-            Button3.Text = diaolog.FileName
+            Button3.Text = dialog.FileName
         End If
 
     End Sub

@@ -10,7 +10,7 @@ Public Class סיכום
         Me.Close()
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MetodaSelect.SelectedIndexChanged
+    Private Sub MetodaSelect_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MetodaSelect.SelectedIndexChanged
 
         ' SelectedItem holds the strings "1" to "6", so each test relies on late-bound conversion
         ' of the string to a number. With nothing selected, no branch runs and the fields keep
