@@ -24,7 +24,7 @@ Public Class סיכום
             MetodaType.Text = Form2.GlobalVariables.metoda1_type
             MetodaAttachments.Text = Form2.GlobalVariables.metoda1_attachments
             MetodaTools.Text = Form2.GlobalVariables.metoda1_tools
-            ElseIf MetodaSelect.SelectedItem = 2 Then
+        ElseIf MetodaSelect.SelectedItem = 2 Then
             MetodaDescription.Text = Form2.GlobalVariables.metoda2_description
             MetodaTime.Value = Form2.GlobalVariables.metoda2_time
             MetodaType.Text = Form2.GlobalVariables.metoda2_type
@@ -49,7 +49,7 @@ Public Class סיכום
             MetodaAttachments.Text = Form2.GlobalVariables.metoda5_attachments
             MetodaTools.Text = Form2.GlobalVariables.metoda5_tools
         ElseIf MetodaSelect.SelectedItem = 6 Then
-        MetodaDescription.Text = Form2.GlobalVariables.metoda6_description
+            MetodaDescription.Text = Form2.GlobalVariables.metoda6_description
             MetodaTime.Value = Form2.GlobalVariables.metoda6_time
             MetodaType.Text = Form2.GlobalVariables.metoda6_type
             MetodaAttachments.Text = Form2.GlobalVariables.metoda6_attachments
